@@ -29,7 +29,7 @@ Public Class ModeTests
         Assert.Equal("kept folder=PIDT_MIG", Read(PidtMig & "vehicle-platform/workspace-only.properties"))
     End Sub
 
-    Private Shared Function Read(file As String) As String
-        Return IO.File.ReadAllText(file).Trim()
+    Private Shared Function Read(name As String) As String
+        Return File.ReadAllText(name).Trim()
     End Function
 End Class

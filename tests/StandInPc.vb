@@ -9,12 +9,10 @@ Module StandInPc
         Directory.SetCurrentDirectory(pc)
     End Sub
 
-    Sub Click(ParamArray buttons As String())
+    Sub Click(button As String)
         Using form As New Form1()
             form.Show()
-            For Each name In buttons
-                CType(form.Controls(name), Button).PerformClick()
-            Next
+            CType(form.Controls(button), Button).PerformClick()
         End Using
     End Sub
 

@@ -7,12 +7,10 @@ Public Class StartTests
         program.SetApartmentState(ApartmentState.STA)
         program.Start()
         Dim form As Form1 = Nothing
-        For i = 1 To 100
-            form = Application.OpenForms.OfType(Of Form1)().FirstOrDefault(Function(f) f.Visible)
-            If form IsNot Nothing Then Exit For
-            Thread.Sleep(100)
-        Next
-        Assert.NotNull(form)
+        Assert.True(Eventually(Function()
+                                   form = Application.OpenForms.OfType(Of Form1)().FirstOrDefault(Function(f) f.Visible)
+                                   Return form IsNot Nothing
+                               End Function))
         form.BeginInvoke(Sub() CType(form.Controls("Button1"), Button).PerformClick())
         Assert.True(program.Join(10000))
     End Sub
